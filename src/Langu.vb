@@ -220,13 +220,13 @@ Public Class Langu
         ' detail text.
         Dim Value(2) As String
         Select Case S
-            Case 0
+            Case 1
                 Value(0) = "软体资讯"
                 Value(1) = ""
                 ' The detail text is three lines joined by vbCrLf, so the label showing it
                 ' must be tall enough for three lines.
                 Value(2) = "设计：王明" & vbCrLf & "网站：HTTP:/ / player.example/" & vbCrLf & "信箱：author@player.example的"
-            Case 1
+            Case 0
                 Value(0) = "軟體資訊"
                 Value(1) = ""
                 Value(2) = "設計：Wang, Ming" & vbCrLf & "網站：Http://player.example/" & vbCrLf & "信箱：author@player.example"
@@ -235,7 +235,9 @@ Public Class Langu
                 Value(1) = ""
                 Value(2) = "design: Wang, Ming" & vbCrLf & "Web site: Http :// player.example /" & vbCrLf & "Mailbox: author@player.example"
             Case 3
-
+                Value(0) = "について Tiny Player"
+                Value(1) = ""
+                Value(2) = "デザイン：Wang, Ming" & vbCrLf & "ウェブサイト：Http://player.example/" & vbCrLf & "メール：author@player.example"
         End Select
         Return Value
     End Function
