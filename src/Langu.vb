@@ -9,14 +9,14 @@ Public Class Langu
     ''' Returns main-window texts. A new array is built on every call, so a caller may change
     ''' the result without affecting later calls.
     ''' </summary>
-    Function LanFormS(ByVal S As Byte) As String()
+    Function LanFormS(ByVal Language As Byte) As String()
         ' Bound 29 gives 30 slots, 0 to 29. A new slot above 29 needs this bound raised first,
         ' or the assignment throws IndexOutOfRangeException.
         Dim Value(29) As String
         ' A number with no matching case, such as 4, returns an array whose slots are all
         ' Nothing. Slots a case never assigns are also Nothing, so callers must handle
         ' Nothing.
-        Select Case S
+        Select Case Language
             Case 0 '---繁體中文
                 Value(0) = "上一首"
                 Value(3) = "停止"
@@ -125,11 +125,11 @@ Public Class Langu
     ''' Returns settings-screen texts. It follows the same rules as LanFormS: a fresh array per
     ''' call, shared slot meanings, and Nothing for unset slots or unknown numbers.
     ''' </summary>
-    Function LanConfS(ByVal S As Byte) As String()
+    Function LanConfS(ByVal Language As Byte) As String()
         ' Bound 18 gives 19 slots, 0 to 18. Slot 16 is assigned in no case, so it is always
         ' Nothing.
         Dim Value(18) As String
-        Select Case S
+        Select Case Language
             Case 0
                 Value(0) = "音樂資料夾"
                 Value(1) = "音樂來源設定"
@@ -215,11 +215,11 @@ Public Class Langu
     ''' <summary>
     ''' Returns about-box texts in three slots.
     ''' </summary>
-    Function LanInforS(ByVal S As Byte) As String()
+    Function LanInforS(ByVal Language As Byte) As String()
         ' Bound 2 gives slots 0 to 2. Slot 0 holds the title, and slot 2 holds the multi-line
         ' detail text.
         Dim Value(2) As String
-        Select Case S
+        Select Case Language
             Case 1
                 Value(0) = "软体资讯"
                 Value(1) = ""
